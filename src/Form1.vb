@@ -10,16 +10,14 @@ Friend Class Form1
         Dim J As Integer
         Nums = Split(Numbers, ",")
         Randomize()
-        ' CShort rounds to nearest, so 0 and 21 each get half the odds of the other indexes on
-        ' every draw.
-        Rand = CShort(Rnd(1) * 21) '0 to 21, must be <22
+        Rand = Int(Rnd(1) * 22) '0 to 21, must be <22
         For J = 0 To btn.Count() - 1
 
             ' Redraws until no button shows this value, so more buttons than values would loop
             ' forever.
             While CheckCaption(Nums(Rand))
 
-                Rand = CShort(Rnd(1) * 21) '0 to 21, must be <22
+                Rand = Int(Rnd(1) * 22) '0 to 21, must be <22
 
             End While
             btn.Item(J).Text = Nums(Rand)
